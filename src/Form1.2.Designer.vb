@@ -1,0 +1,56 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Setlbl As System.Windows.Forms.Label
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents Filemenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Syukei As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Syokika As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BarToolStripMenuItem As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Endd As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents GnLbl As System.Windows.Forms.Label
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents Tuki3 As System.Windows.Forms.Label
+    Friend WithEvents Tuki2 As System.Windows.Forms.Label
+    Friend WithEvents Tuki1 As System.Windows.Forms.Label
+    Friend WithEvents Tuki12 As System.Windows.Forms.Label
+    Friend WithEvents Tuki11 As System.Windows.Forms.Label
+    Friend WithEvents Tuki10 As System.Windows.Forms.Label
+    Friend WithEvents Tuki9 As System.Windows.Forms.Label
+    Friend WithEvents Tuki8 As System.Windows.Forms.Label
+    Friend WithEvents Tuki7 As System.Windows.Forms.Label
+    Friend WithEvents Tuki6 As System.Windows.Forms.Label
+    Friend WithEvents Tuki5 As System.Windows.Forms.Label
+    Friend WithEvents Tuki4 As System.Windows.Forms.Label
+    Friend WithEvents Panel5 As System.Windows.Forms.Panel
+    Friend WithEvents Panel6 As System.Windows.Forms.Panel
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Hi31 As System.Windows.Forms.Label
+    Friend WithEvents Hi30 As System.Windows.Forms.Label
+    Friend WithEvents Hi29 As System.Windows.Forms.Label
+    Friend WithEvents Hi28 As System.Windows.Forms.Label
+    Friend WithEvents Hi27 As System.Windows.Forms.Label
+    Friend WithEvents Hi26 As System.Windows.Forms.Label
+    Friend WithEvents Hi24 As System.Windows.Forms.Label
+    Friend WithEvents Hi23 As System.Windows.Forms.Label
+    Friend WithEvents Hi22 As System.Windows.Forms.Label
+    Friend WithEvents Hi21 As System.Windows.Forms.Label
+    Friend WithEvents Hi20 As System.Windows.Forms.Label
+    Friend WithEvents Hi19 As System.Windows.Forms.Label
+    Friend WithEvents Hi18 As System.Windows.Forms.Label
+    Friend WithEvents Hi17 As System.Windows.Forms.Label
+    Friend WithEvents Hi25 As System.Windows.Forms.Label
+    Friend WithEvents Hi16 As System.Windows.Forms.Label
+    Friend WithEvents Hi15 As System.Windows.Forms.Label
+    Friend WithEvents Hi14 As System.Windows.Forms.Label
+    Friend WithEvents Hi13 As System.Windows.Forms.Label
+    Friend WithEvents Hi12 As System.Windows.Forms.Label
+End Class

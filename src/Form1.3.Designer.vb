@@ -1,0 +1,52 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Syoti13 As System.Windows.Forms.RadioButton
+    Friend WithEvents Syoti12 As System.Windows.Forms.RadioButton
+    Friend WithEvents Syoti11 As System.Windows.Forms.RadioButton
+    Friend WithEvents Syoti10 As System.Windows.Forms.RadioButton
+    Friend WithEvents Syoti9 As System.Windows.Forms.RadioButton
+    Friend WithEvents Syoti8 As System.Windows.Forms.RadioButton
+    Friend WithEvents Syoti7 As System.Windows.Forms.RadioButton
+    Friend WithEvents Syoti6 As System.Windows.Forms.RadioButton
+    Friend WithEvents Syoti5 As System.Windows.Forms.RadioButton
+    Friend WithEvents Syoti4 As System.Windows.Forms.RadioButton
+    Friend WithEvents Syoti3 As System.Windows.Forms.RadioButton
+    Friend WithEvents Syoti2 As System.Windows.Forms.RadioButton
+    Friend WithEvents Syoti1 As System.Windows.Forms.RadioButton
+    Friend WithEvents Jigen11 As System.Windows.Forms.RadioButton
+    Friend WithEvents Jigen10 As System.Windows.Forms.RadioButton
+    Friend WithEvents Jigen9 As System.Windows.Forms.RadioButton
+    Friend WithEvents Jigen8 As System.Windows.Forms.RadioButton
+    Friend WithEvents Jigen7 As System.Windows.Forms.RadioButton
+    Friend WithEvents Jigen6 As System.Windows.Forms.RadioButton
+    Friend WithEvents Jigen5 As System.Windows.Forms.RadioButton
+    Friend WithEvents Jigen4 As System.Windows.Forms.RadioButton
+    Friend WithEvents Jigen3 As System.Windows.Forms.RadioButton
+    Friend WithEvents Jigen2 As System.Windows.Forms.RadioButton
+    Friend WithEvents Jigen1 As System.Windows.Forms.RadioButton
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Help As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Gakunen0 As System.Windows.Forms.RadioButton
+    Friend WithEvents Jigen0 As System.Windows.Forms.RadioButton
+    Friend WithEvents Skan0 As System.Windows.Forms.RadioButton
+    Friend WithEvents Syoti0 As System.Windows.Forms.RadioButton
+    Friend WithEvents Panel8 As System.Windows.Forms.Panel
+    Friend WithEvents Kumi20 As System.Windows.Forms.RadioButton
+    Friend WithEvents Kumi19 As System.Windows.Forms.RadioButton
+    Friend WithEvents Kumi18 As System.Windows.Forms.RadioButton
+    Friend WithEvents Kumi17 As System.Windows.Forms.RadioButton
+    Friend WithEvents Kumi16 As System.Windows.Forms.RadioButton
+    Friend WithEvents Kumi15 As System.Windows.Forms.RadioButton
+    Friend WithEvents Kumi14 As System.Windows.Forms.RadioButton
+    Friend WithEvents Kumi13 As System.Windows.Forms.RadioButton
+    Friend WithEvents Kumi12 As System.Windows.Forms.RadioButton
+    Friend WithEvents Kumi11 As System.Windows.Forms.RadioButton
+    Friend WithEvents Kumi10 As System.Windows.Forms.RadioButton
+    Friend WithEvents Kumi0 As System.Windows.Forms.RadioButton
+    Friend WithEvents Kumi9 As System.Windows.Forms.RadioButton
+    Friend WithEvents Kumi6 As System.Windows.Forms.RadioButton
+    Friend WithEvents Kumi8 As System.Windows.Forms.RadioButton
+    Friend WithEvents Kumi5 As System.Windows.Forms.RadioButton
+    Friend WithEvents Kumi7 As System.Windows.Forms.RadioButton
+End Class

@@ -1,0 +1,53 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Kumi4 As System.Windows.Forms.RadioButton
+    Friend WithEvents Kumi3 As System.Windows.Forms.RadioButton
+    Friend WithEvents Kumi2 As System.Windows.Forms.RadioButton
+    Friend WithEvents Kumi1 As System.Windows.Forms.RadioButton
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Panel9 As System.Windows.Forms.Panel
+    Friend WithEvents Nam10 As System.Windows.Forms.Label
+    Friend WithEvents Nam9 As System.Windows.Forms.Label
+    Friend WithEvents Nam8 As System.Windows.Forms.Label
+    Friend WithEvents Nam7 As System.Windows.Forms.Label
+    Friend WithEvents Nam6 As System.Windows.Forms.Label
+    Friend WithEvents Nam5 As System.Windows.Forms.Label
+    Friend WithEvents Nam4 As System.Windows.Forms.Label
+    Friend WithEvents Nam3 As System.Windows.Forms.Label
+    Friend WithEvents Nam2 As System.Windows.Forms.Label
+    Friend WithEvents Nam1 As System.Windows.Forms.Label
+    Friend WithEvents Label101 As System.Windows.Forms.Label
+    Friend WithEvents Nam50 As System.Windows.Forms.Label
+    Friend WithEvents Nam49 As System.Windows.Forms.Label
+    Friend WithEvents Nam48 As System.Windows.Forms.Label
+    Friend WithEvents Nam47 As System.Windows.Forms.Label
+    Friend WithEvents Nam46 As System.Windows.Forms.Label
+    Friend WithEvents Nam45 As System.Windows.Forms.Label
+    Friend WithEvents Nam44 As System.Windows.Forms.Label
+    Friend WithEvents Nam43 As System.Windows.Forms.Label
+    Friend WithEvents Nam42 As System.Windows.Forms.Label
+    Friend WithEvents Nam41 As System.Windows.Forms.Label
+    Friend WithEvents Nam40 As System.Windows.Forms.Label
+    Friend WithEvents Nam39 As System.Windows.Forms.Label
+    Friend WithEvents Nam38 As System.Windows.Forms.Label
+    Friend WithEvents Nam37 As System.Windows.Forms.Label
+    Friend WithEvents Nam36 As System.Windows.Forms.Label
+    Friend WithEvents Nam35 As System.Windows.Forms.Label
+    Friend WithEvents Nam34 As System.Windows.Forms.Label
+    Friend WithEvents Nam33 As System.Windows.Forms.Label
+    Friend WithEvents Nam32 As System.Windows.Forms.Label
+    Friend WithEvents Nam31 As System.Windows.Forms.Label
+    Friend WithEvents Nam30 As System.Windows.Forms.Label
+    Friend WithEvents Nam29 As System.Windows.Forms.Label
+    Friend WithEvents Nam28 As System.Windows.Forms.Label
+    Friend WithEvents Nam27 As System.Windows.Forms.Label
+    Friend WithEvents Nam26 As System.Windows.Forms.Label
+    Friend WithEvents Nam25 As System.Windows.Forms.Label
+    Friend WithEvents Nam24 As System.Windows.Forms.Label
+    Friend WithEvents Nam23 As System.Windows.Forms.Label
+    Friend WithEvents Nam22 As System.Windows.Forms.Label
+    Friend WithEvents Nam21 As System.Windows.Forms.Label
+    Friend WithEvents Nam20 As System.Windows.Forms.Label
+    Friend WithEvents Nam19 As System.Windows.Forms.Label
+End Class
