@@ -293,44 +293,49 @@ Partial Public Class Form1
                 End If
             Next
             Gakunen1.Text = GNM(1, 0) : Gakunen2.Text = GNM(2, 0) : Gakunen3.Text = GNM(3, 0) : Gakunen4.Text = GNM(4, 0) : Gakunen5.Text = GNM(5, 0) : Gakunen6.Text = GNM(6, 0)
-            '========================================================================================================操作ボタンの入力初期設定===========================================================
-            Panel1.Visible = False : Panel2.Visible = False : Panel3.Visible = False : Panel4.Visible = False : Panel5.Visible = False : Panel6.Visible = False : Panel8.Visible = False : Panel9.Visible = False : Button1.Visible = False : Button2.Visible = False : ListBox1.Visible = False : Setlbl.Visible = False
-            Dim ctrl As Control
-            For Each ctrl In Me.Controls
-                If ctrl.Tag IsNot Nothing AndAlso ctrl.Tag.ToString() = "obj" Then
-                    ctrl.Visible = True
-                End If
-            Next
-            For t2 As Integer = 1 To 60 : stname(t2).Visible = False : Next
-            Dim t3 As System.Windows.Forms.RadioButton
-            For Each t3 In Me.Panel1.Controls : t3.BackColor = Color.White : Next
-            Dim t4 As System.Windows.Forms.RadioButton
-            For Each t4 In Me.Panel2.Controls : t4.BackColor = Color.White : Next
-            Dim t5 As System.Windows.Forms.RadioButton
-            For Each t5 In Me.Panel3.Controls : t5.BackColor = Color.White : Next
-            Dim t6 As System.Windows.Forms.RadioButton
-            For Each t6 In Me.Panel6.Controls : t6.BackColor = Color.White : Next
-            For t7 As Integer = 1 To 31 : hiname(t7).BackColor = Color.White : Next
-            For k As Integer = 1 To 12 : tkname(k).BackColor = Color.White : Next
-
-            ' Zeroing the selections makes the next click on any grade or class pass its "<>
-            ' current" check and reload.
-            gnbg = 0 : jibg = 0 : skbg = 0 : sybg = 0 : tkbg = 0 : hibg = 0
-            Jigen0.Checked = True : Skan0.Checked = True : Syoti0.Checked = True : Button1.ForeColor = Color.Silver
-            Gakunen0.Checked = True : Syukei.Enabled = True : Correct.Enabled = True : Syokika.Enabled = True
-            GnLbl.Visible = True : GnLbl.BringToFront()
-            Panel1.Visible = True : Gakunen1.Visible = True : Gakunen2.Visible = False : Gakunen3.Visible = False : Gakunen4.Visible = False : Gakunen5.Visible = False : Gakunen6.Visible = False
-            Label1.Visible = False
-            If gnsu >= 2 Then Gakunen2.Visible = True
-            If gnsu >= 3 Then Gakunen3.Visible = True
-            If gnsu >= 4 Then Gakunen4.Visible = True
-            If gnsu >= 5 Then Gakunen5.Visible = True
-            If gnsu >= 6 Then Gakunen6.Visible = True
-            ' 22 per grade plus 25. For example, 3 grades gives 91.
-            Panel1.Height = 22 * gnsu + 25
-            PictureBox1.Visible = False
-            Button3.Visible = False
+            Gamen()
         End If
+    End Sub
+
+    '学年ボタン、選択パネル、一覧の入力画面を出す。
+    Private Sub Gamen()
+        '========================================================================================================操作ボタンの入力初期設定===========================================================
+        Panel1.Visible = False : Panel2.Visible = False : Panel3.Visible = False : Panel4.Visible = False : Panel5.Visible = False : Panel6.Visible = False : Panel8.Visible = False : Panel9.Visible = False : Button1.Visible = False : Button2.Visible = False : ListBox1.Visible = False : Setlbl.Visible = False
+        Dim ctrl As Control
+        For Each ctrl In Me.Controls
+            If ctrl.Tag IsNot Nothing AndAlso ctrl.Tag.ToString() = "obj" Then
+                ctrl.Visible = True
+            End If
+        Next
+        For t2 As Integer = 1 To 60 : stname(t2).Visible = False : Next
+        Dim t3 As System.Windows.Forms.RadioButton
+        For Each t3 In Me.Panel1.Controls : t3.BackColor = Color.White : Next
+        Dim t4 As System.Windows.Forms.RadioButton
+        For Each t4 In Me.Panel2.Controls : t4.BackColor = Color.White : Next
+        Dim t5 As System.Windows.Forms.RadioButton
+        For Each t5 In Me.Panel3.Controls : t5.BackColor = Color.White : Next
+        Dim t6 As System.Windows.Forms.RadioButton
+        For Each t6 In Me.Panel6.Controls : t6.BackColor = Color.White : Next
+        For t7 As Integer = 1 To 31 : hiname(t7).BackColor = Color.White : Next
+        For k As Integer = 1 To 12 : tkname(k).BackColor = Color.White : Next
+
+        ' Zeroing the selections makes the next click on any grade or class pass its "<>
+        ' current" check and reload.
+        gnbg = 0 : jibg = 0 : skbg = 0 : sybg = 0 : tkbg = 0 : hibg = 0
+        Jigen0.Checked = True : Skan0.Checked = True : Syoti0.Checked = True : Button1.ForeColor = Color.Silver
+        Gakunen0.Checked = True : Syukei.Enabled = True : Correct.Enabled = True : Syokika.Enabled = True
+        GnLbl.Visible = True : GnLbl.BringToFront()
+        Panel1.Visible = True : Gakunen1.Visible = True : Gakunen2.Visible = False : Gakunen3.Visible = False : Gakunen4.Visible = False : Gakunen5.Visible = False : Gakunen6.Visible = False
+        Label1.Visible = False
+        If gnsu >= 2 Then Gakunen2.Visible = True
+        If gnsu >= 3 Then Gakunen3.Visible = True
+        If gnsu >= 4 Then Gakunen4.Visible = True
+        If gnsu >= 5 Then Gakunen5.Visible = True
+        If gnsu >= 6 Then Gakunen6.Visible = True
+        ' 22 per grade plus 25. For example, 3 grades gives 91.
+        Panel1.Height = 22 * gnsu + 25
+        PictureBox1.Visible = False
+        Button3.Visible = False
     End Sub
 
     Private Sub Gakunen1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Gakunen1.Click

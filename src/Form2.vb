@@ -715,7 +715,7 @@ Public Class Form2
                 kmsu = Integer.Parse(GNM(a, 1))
                 Dim i2 As Integer = 0
                 Dim j2 As Integer = 0
-                flnm = CurDir() + "\hkndata\ksudata" + a.ToString + ".csv"
+                flnm = CurDir() + "\hkndata\ksudata" + If(Form1.smp = 1, "s", a.ToString) + ".csv"
                 Using parser2 As New FileIO.TextFieldParser(flnm, System.Text.Encoding.GetEncoding("SHIFT_JIS"))
                     parser2.TextFieldType = FileIO.FieldType.Delimited
                     parser2.SetDelimiters(",")
@@ -770,7 +770,7 @@ Public Class Form2
         End If
         If kmk = 2 Then
             kmsu = Integer.Parse(GNM(gnbg, 1))
-            flnm = CurDir() + "\hkndata\ksudata" + gnbg.ToString + ".csv"
+            flnm = CurDir() + "\hkndata\ksudata" + If(Form1.smp = 1, "s", gnbg.ToString) + ".csv"
             Using parser2 As New FileIO.TextFieldParser(flnm, System.Text.Encoding.GetEncoding("SHIFT_JIS"))
                 parser2.TextFieldType = FileIO.FieldType.Delimited
                 parser2.SetDelimiters(",")
@@ -819,7 +819,7 @@ Public Class Form2
         End If
         If kmk = 3 Then
             kmsu = Integer.Parse(GNM(gnbg, 1))
-            flnm = CurDir() + "\hkndata\ksudata" + gnbg.ToString + ".csv"
+            flnm = CurDir() + "\hkndata\ksudata" + If(Form1.smp = 1, "s", gnbg.ToString) + ".csv"
             Using parser2 As New FileIO.TextFieldParser(flnm, System.Text.Encoding.GetEncoding("SHIFT_JIS"))
                 parser2.TextFieldType = FileIO.FieldType.Delimited
                 parser2.SetDelimiters(",")
@@ -1144,7 +1144,7 @@ Public Class Form2
             If i = 60 Then Exit Do
         Loop
         kmsu = Integer.Parse(GNM(gnbg, 1))
-        Dim flnm As String = CurDir() + "\hkndata\ksudata" + gnbg.ToString + ".csv"
+        Dim flnm As String = CurDir() + "\hkndata\ksudata" + If(Form1.smp = 1, "s", gnbg.ToString) + ".csv"
         Using parser2 As New FileIO.TextFieldParser(flnm, System.Text.Encoding.GetEncoding("SHIFT_JIS"))
             parser2.TextFieldType = FileIO.FieldType.Delimited
             parser2.SetDelimiters(",")

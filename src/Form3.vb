@@ -409,16 +409,16 @@ Public Class Form3
                 Mislbl.Left = 488
                 Mislbl.Top = 480
                 Mislbl.Visible = True
-                ' Relative path, resolved against the current directory.
-                player = New System.Media.SoundPlayer("maindata\bu.wav")
+                player = New System.Media.SoundPlayer(CurDir() + "\maindata\bu.wav")
                 player.Play()
                 Exit Sub
             End If
         End If
         If sagyo = 1 Then                           'クラス名を設定中。クラス数を設定、クラス名を書き込む。
             mis = 0                                 '間違いの場所を示す。
+            For ii = 1 To 20 : CNM(ii, gnbg) = Controls.Find("Cname" & ii, True)(0).Text : Next    '表示中の学年のクラス名を配列にセット。
             For i = 1 To gnsu
-                For ii = 1 To kmsu
+                For ii = 1 To Integer.Parse(GNM(i, 1))
                     If CNM(ii, i) = "" Then
                         mis = ii + 100              '未入の場所を設定。
                         ' The message is built in two parts: the grade name and " (" here, then
@@ -448,7 +448,7 @@ Public Class Form3
                 Mislbl.Left = 488
                 Mislbl.Top = 480
                 Mislbl.Visible = True
-                player = New System.Media.SoundPlayer("maindata\bu.wav")
+                player = New System.Media.SoundPlayer(CurDir() + "\maindata\bu.wav")
                 player.Play()
                 Exit Sub
             End If
@@ -1673,7 +1673,7 @@ Public Class Form3
             Tsmenu4.Enabled = False
             hcp = 0
             dosa = 0
-            player = New System.Media.SoundPlayer("maindata\shu.wav")
+            player = New System.Media.SoundPlayer(CurDir() + "\maindata\shu.wav")
             player.Play()
         End If
         DataGridView1.ClearSelection()
