@@ -1,0 +1,98 @@
+Public Class MenuTests
+    Inherits FormTest
+
+    <Fact>
+    Public Sub SyukeiOpensTheTallyOfTheWholeSchool()
+        SetUp()
+        Dim f = Start()
+        Klik(f.PictureBox1, f.Gakunen2, f.Kumi1, f.Nam1, f.Tuki7, f.Hi7, f.Jigen4, f.Skan22, f.Syoti11, f.Button1)
+        Dim hurt As String = Nothing
+        Modal(Sub() f.Syukei.PerformClick(),
+              Sub(x)
+                  Dim f2 = DirectCast(x, TheHoken.Form2)
+                  Assert.Equal(f.Left, f2.Left)
+                  Klik(f2.Taisyo1)
+                  hurt = Total(f2, "打撲")
+              End Sub)
+        Assert.Equal("1", hurt)
+    End Sub
+
+    <Fact>
+    Public Sub CorrectRenamesAGradeAndAClassOnForm1()
+        SetUp()
+        Dim f = Start()
+        Klik(f.PictureBox1)
+        Modal(Sub() f.Correct.PerformClick(),
+              Sub(x)
+                  Dim f3 = DirectCast(x, TheHoken.Form3)
+                  Assert.Equal(1, f3.tes)
+                  f3.Gname1.Text = "一年"
+                  Klik(f3.Button1)
+                  f3.Cname1.Text = "C"
+                  Klik(f3.Button1)
+              End Sub)
+        Assert.Equal("一年", f.Gakunen1.Text)
+        Assert.True(f.Panel1.Visible)
+        Klik(f.Gakunen1)
+        Assert.Equal("C", f.Kumi1.Text)
+        Assert.Equal({"No,C,B", "1,山田,川口"}, Lines("namedata1.csv").Take(2))
+        Assert.Equal({"No,A,B", "1,0,0"}, Lines("ksudata1.csv").Take(2))
+    End Sub
+
+    <Fact>
+    Public Sub SyokikaRunsTheSetupAgainWithTheCountsAtZero()
+        SetUp()
+        Dim f = Start()
+        Klik(f.PictureBox1, f.Gakunen1, f.Kumi1, f.Nam2, f.Tuki4, f.Hi1, f.Jigen1, f.Skan1, f.Syoti1, f.Button1)
+        Assert.Equal("2,1,0", Lines("ksudata1.csv")(2))
+        Modal(Sub() f.Syokika.PerformClick(), AddressOf Ok,
+              Sub(x)
+                  Dim f3 = DirectCast(x, TheHoken.Form3)
+                  Assert.Equal(0, f3.tes)
+                  f3.Cngnsu.Value = 1
+                  MouseDown(f3.Cngnsu)
+                  f3.Gname1.Text = "中1"
+                  Klik(f3.Button1)
+                  f3.Cngnsu.Value = 2
+                  MouseDown(f3.Cngnsu)
+                  f3.Cname1.Text = "A"
+                  f3.Cname2.Text = "B"
+                  Klik(f3.Button1)
+                  f3.DataGridView1.Rows(0).Cells(1).Value = "北"
+                  f3.DataGridView1.Rows(0).Cells(2).Value = "南"
+                  Klik(f3.Button3)
+              End Sub)
+        Assert.Equal("2,0,0", Lines("ksudata1.csv")(2))
+        Assert.Equal({"中1,nul,nul,nul,nul,nul", "2,0,0,0,0,0"}, Lines("gakdata.csv"))
+        Assert.Equal("中1", f.Gakunen1.Text)
+        Assert.False(f.Gakunen2.Visible)
+        Assert.False(f.PictureBox1.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub SyokikaLeftUnfinishedShowsTheTitleAndCancelKeepsTheData()
+        SetUp()
+        Dim f = Start()
+        Klik(f.PictureBox1)
+        Modal(Sub() f.Syokika.PerformClick(), Sub(box) box.DialogResult = DialogResult.Cancel)
+        Assert.Equal({"1年,2年,nul,nul,nul,nul", "2,1,0,0,0,0"}, Lines("gakdata.csv"))
+        Assert.False(f.PictureBox1.Visible)
+        Modal(Sub() f.Syokika.PerformClick(), AddressOf Ok,
+              Sub(x)
+                  Dim f3 = DirectCast(x, TheHoken.Form3)
+                  f3.Cngnsu.Value = 1
+                  MouseDown(f3.Cngnsu)
+                  f3.Gname1.Text = "1年"
+                  Klik(f3.Button1)
+                  f3.Cngnsu.Value = 1
+                  MouseDown(f3.Cngnsu)
+                  f3.Cname1.Text = "A"
+                  Klik(f3.Button1)
+                  ' Closed at the names step with no names: Form3 marks the program not set up.
+              End Sub)
+        Assert.Equal("0,0,0,0,0,0", Lines("gakdata.csv")(0))
+        Assert.True(f.PictureBox1.Visible)
+        Assert.True(f.Button3.Visible)
+        Assert.False(f.Syukei.Enabled)
+    End Sub
+End Class
