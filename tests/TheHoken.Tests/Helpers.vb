@@ -55,6 +55,18 @@ Public MustInherit Class FormTest
     End Sub
 
     ''' <summary>
+    ''' Form3's steps 0 and 1: sets the count on the spinner as a user does (the number, then a
+    ''' click on it), then types the names into the boxes prefix1, prefix2, and so on.
+    ''' </summary>
+    Protected Shared Sub Boxes(ByVal f3 As TheHoken.Form3, ByVal prefix As String, ByVal ParamArray names() As String)
+        f3.Cngnsu.Value = names.Length
+        MouseDown(f3.Cngnsu)
+        For i = 0 To names.Length - 1
+            f3.Controls.Find(prefix & (i + 1), True)(0).Text = names(i)
+        Next
+    End Sub
+
+    ''' <summary>
     ''' Runs open, which shows modal forms one after another (a MessageBox is one too); each step
     ''' drives the next of them, which is closed after it unless the step answered it.
     ''' </summary>

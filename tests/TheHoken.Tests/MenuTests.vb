@@ -49,14 +49,9 @@ Public Class MenuTests
               Sub(x)
                   Dim f3 = DirectCast(x, TheHoken.Form3)
                   Assert.Equal(0, f3.tes)
-                  f3.Cngnsu.Value = 1
-                  MouseDown(f3.Cngnsu)
-                  f3.Gname1.Text = "中1"
+                  Boxes(f3, "Gname", "中1")
                   Klik(f3.Button1)
-                  f3.Cngnsu.Value = 2
-                  MouseDown(f3.Cngnsu)
-                  f3.Cname1.Text = "A"
-                  f3.Cname2.Text = "B"
+                  Boxes(f3, "Cname", "A", "B")
                   Klik(f3.Button1)
                   f3.DataGridView1.Rows(0).Cells(1).Value = "北"
                   f3.DataGridView1.Rows(0).Cells(2).Value = "南"
@@ -80,13 +75,9 @@ Public Class MenuTests
         Modal(Sub() f.Syokika.PerformClick(), AddressOf Ok,
               Sub(x)
                   Dim f3 = DirectCast(x, TheHoken.Form3)
-                  f3.Cngnsu.Value = 1
-                  MouseDown(f3.Cngnsu)
-                  f3.Gname1.Text = "1年"
+                  Boxes(f3, "Gname", "1年")
                   Klik(f3.Button1)
-                  f3.Cngnsu.Value = 1
-                  MouseDown(f3.Cngnsu)
-                  f3.Cname1.Text = "A"
+                  Boxes(f3, "Cname", "A")
                   Klik(f3.Button1)
                   ' Closed at the names step with no names: Form3 marks the program not set up.
               End Sub)

@@ -1,36 +1,18 @@
 Public Class SetupTests
     Inherits FormTest
 
-    ''' <summary>Step 0 of Form3: the grade count and names.</summary>
-    Private Shared Sub Grades(ByVal f3 As TheHoken.Form3, ByVal ParamArray names() As String)
-        f3.Cngnsu.Value = names.Length
-        MouseDown(f3.Cngnsu)
-        For i = 0 To names.Length - 1
-            f3.Controls.Find("Gname" & (i + 1), True)(0).Text = names(i)
-        Next
-        Klik(f3.Button1)
-    End Sub
-
-    ''' <summary>Step 1 of Form3: class count and names of the grade on screen, typed.</summary>
-    Private Shared Sub Classes(ByVal f3 As TheHoken.Form3, ByVal ParamArray names() As String)
-        f3.Cngnsu.Value = names.Length
-        MouseDown(f3.Cngnsu)
-        For i = 0 To names.Length - 1
-            f3.Controls.Find("Cname" & (i + 1), True)(0).Text = names(i)
-        Next
-    End Sub
-
     <Fact>
     Public Sub SetupWritesTheFilesAndTheTitleThenShowsTheGrades()
         Dim f = Start()
         Modal(Sub() Klik(f.PictureBox1), AddressOf Ok,
               Sub(x)
                   Dim f3 = DirectCast(x, TheHoken.Form3)
-                  Grades(f3, "1年", "2年")
-                  Classes(f3, "A", "B")
+                  Boxes(f3, "Gname", "1年", "2年")
+                  Klik(f3.Button1)
+                  Boxes(f3, "Cname", "A", "B")
                   Klik(f3.Ghname2)
                   ' The grade on screen has more classes than 1年 and its names are only typed.
-                  Classes(f3, "1", "2", "3")
+                  Boxes(f3, "Cname", "1", "2", "3")
                   Klik(f3.Button1)
                   Assert.False(f3.Mislbl.Visible, f3.Mislbl.Text)
                   Assert.Equal(2, f3.sagyo)
@@ -71,13 +53,14 @@ Public Class SetupTests
         Modal(Sub() Klik(f.PictureBox1), AddressOf Ok,
               Sub(x)
                   Dim f3 = DirectCast(x, TheHoken.Form3)
-                  Grades(f3, "1年", "")
+                  Boxes(f3, "Gname", "1年", "")
+                  Klik(f3.Button1)
                   Assert.Equal(0, f3.sagyo)
                   Assert.True(f3.Mislbl.Visible)
                   Assert.Equal("ミス!!  2番目の学年名、未入力 ", f3.Mislbl.Text)
                   f3.Gname2.Text = "2年"
                   Klik(f3.Button1)
-                  Classes(f3, "A", "ABC")
+                  Boxes(f3, "Cname", "A", "ABC")
                   Klik(f3.Button1)
                   Assert.Equal(1, f3.sagyo)
                   Assert.Equal("1年 (2)番目のクラス名の文字数 ", f3.Mislbl.Text)
