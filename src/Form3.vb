@@ -1481,6 +1481,14 @@ Public Class Form3
         End If
         TextBox2.Focus()
     End Sub
+    ''' <summary>
+    ''' A double-click opens the cell for typing; CellClick has moved the focus to TextBox2.
+    ''' </summary>
+    Private Sub DataGridView1_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellDoubleClick
+        If e.RowIndex < 0 Or e.ColumnIndex < 1 Then Exit Sub
+        DataGridView1.Focus()
+        DataGridView1.BeginEdit(True)
+    End Sub
     Private Sub Form1_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.MouseEnter
         TextBox2.Focus()
     End Sub

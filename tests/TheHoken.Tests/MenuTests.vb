@@ -40,6 +40,26 @@ Public Class MenuTests
     End Sub
 
     <Fact>
+    Public Sub CorrectTypesANameIntoTheGridAfterADoubleClick()
+        SetUp()
+        Dim f = Start()
+        Klik(f.PictureBox1)
+        Modal(Sub() f.Correct.PerformClick(),
+              Sub(x)
+                  Dim f3 = DirectCast(x, TheHoken.Form3)
+                  Klik(f3.Button1, f3.Button1)
+                  Dim g = f3.DataGridView1
+                  g.CurrentCell = g.Rows(1).Cells(2)
+                  Fire(g, "CellClick", New DataGridViewCellEventArgs(2, 1))
+                  Fire(g, "CellDoubleClick", New DataGridViewCellEventArgs(2, 1))
+                  g.EditingControl.Text = "Mori"
+                  g.EndEdit()
+                  Klik(f3.Button3)
+              End Sub)
+        Assert.Equal("2,田中,Mori", Lines("namedata1.csv")(2))
+    End Sub
+
+    <Fact>
     Public Sub SyokikaRunsTheSetupAgainWithTheCountsAtZero()
         SetUp()
         Dim f = Start()
