@@ -115,6 +115,8 @@ Partial Public Class Form1
             pathK = CurDir() & "\hkndata\ksudatas.csv"
         End If
         'アクセスしたいテキストファイルのパスを指定
+        ' Names of the grade read before do not stay past the end of a shorter file.
+        Array.Clear(NM, 0, NM.Length)
         'csvファイルをShift JISで開く
         Using MyReader As New FileIO.TextFieldParser(pathN, System.Text.Encoding.GetEncoding(mcode))
 
@@ -526,14 +528,15 @@ Partial Public Class Form1
         If kmbg = 20 Then Kumi20.BackColor = Color.FromArgb(255, 192, 255)
         '==========================================================================================================================
         stsu = 0
+        ' No pupil of the new class is chosen yet.
+        stbg = 0
         ' Scans down from seat 60 to find the last filled seat. Cells the file did not reach are
         ' Nothing, which VB's string comparison treats as equal to "", so they count as empty. A
         ' single space also counts as empty.
         For t As Integer = 60 To 1 Step -1
             If NM(kmbg, t) <> "" And NM(kmbg, t) <> " " Then stsu = t : Exit For
         Next
-        ' A class with no names returns before the labels and the list are changed.
-        If stsu = 0 Then Exit Sub
+        ' A class with no names hides every label, as stsu is 0.
         For t As Integer = 1 To 60
             If t <= stsu And NM(kmbg, t) <> "" And NM(kmbg, t) <> " " Then
                 ' Blank seats below stsu are hidden but keep their positions, so each label stays

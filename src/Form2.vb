@@ -716,6 +716,7 @@ Public Class Form2
                 Dim i2 As Integer = 0
                 Dim j2 As Integer = 0
                 flnm = CurDir() + "\hkndata\ksudata" + If(Form1.smp = 1, "s", a.ToString) + ".csv"
+                Array.Clear(KS, 0, KS.Length)                 'Counts read before do not stay past the end of a shorter file.
                 Using parser2 As New FileIO.TextFieldParser(flnm, System.Text.Encoding.GetEncoding("SHIFT_JIS"))
                     parser2.TextFieldType = FileIO.FieldType.Delimited
                     parser2.SetDelimiters(",")
@@ -771,6 +772,7 @@ Public Class Form2
         If kmk = 2 Then
             kmsu = Integer.Parse(GNM(gnbg, 1))
             flnm = CurDir() + "\hkndata\ksudata" + If(Form1.smp = 1, "s", gnbg.ToString) + ".csv"
+            Array.Clear(KS, 0, KS.Length)                 'Counts read before do not stay past the end of a shorter file.
             Using parser2 As New FileIO.TextFieldParser(flnm, System.Text.Encoding.GetEncoding("SHIFT_JIS"))
                 parser2.TextFieldType = FileIO.FieldType.Delimited
                 parser2.SetDelimiters(",")
@@ -820,6 +822,7 @@ Public Class Form2
         If kmk = 3 Then
             kmsu = Integer.Parse(GNM(gnbg, 1))
             flnm = CurDir() + "\hkndata\ksudata" + If(Form1.smp = 1, "s", gnbg.ToString) + ".csv"
+            Array.Clear(KS, 0, KS.Length)                 'Counts read before do not stay past the end of a shorter file.
             Using parser2 As New FileIO.TextFieldParser(flnm, System.Text.Encoding.GetEncoding("SHIFT_JIS"))
                 parser2.TextFieldType = FileIO.FieldType.Delimited
                 parser2.SetDelimiters(",")
@@ -1145,6 +1148,7 @@ Public Class Form2
         Loop
         kmsu = Integer.Parse(GNM(gnbg, 1))
         Dim flnm As String = CurDir() + "\hkndata\ksudata" + If(Form1.smp = 1, "s", gnbg.ToString) + ".csv"
+        Array.Clear(KS, 0, KS.Length)                 'Counts read before do not stay past the end of a shorter file.
         Using parser2 As New FileIO.TextFieldParser(flnm, System.Text.Encoding.GetEncoding("SHIFT_JIS"))
             parser2.TextFieldType = FileIO.FieldType.Delimited
             parser2.SetDelimiters(",")

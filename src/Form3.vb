@@ -173,7 +173,7 @@ Public Class Form3
                 ' A blank cell, or one holding only a full-width space, becomes a single
                 ' half-width space so every field stays present. Datagd turns " " back into an
                 ' empty cell.
-                If wk = Nothing Or wk.ToString = "　" Then
+                If wk = Nothing OrElse wk.ToString = "　" Then
                     NM(cn, rn) = " "                'データの入力のない配列を表示する時は、スペースとする。
                     ' Any class with no name in row 1 marks the whole grade as not entered.
                     If rn = 1 Then
@@ -699,6 +699,8 @@ Public Class Form3
             If gnsu >= 6 Then
                 Ghname6.Visible = True
             End If
+            ' Step 1 always starts on grade 1.
+            gnbg = 1                                'クラス名の設定で戻ってきた時に使う。
             ' The spinner starts at grade gnbg's stored count.
             Cngnsu.Value = Integer.Parse(GNM(gnbg, 1))       '再指定のために、クラス数の初期値を決める。
             kmsu = Integer.Parse(GNM(gnbg, 1))
@@ -762,8 +764,6 @@ Public Class Form3
             TextBox1.SelectionStart = 0
             Gcolor()                                'クラス名を訂正の時に色をつけるため。
             Ghname1.BackColor = Color.FromArgb(255, 192, 255)
-            ' Step 1 always starts on grade 1.
-            gnbg = 1                                'クラス名の設定で戻ってきた時に使う。
             Mislbl.Visible = False
             Button3.Visible = False
             Button1.Focus()
@@ -810,10 +810,10 @@ Public Class Form3
             ' Outside test mode every namedata file is rewritten here with its class header and 60
             ' blank rows, which erases names saved earlier. Button2_Click warns about this.
             If tes = 0 Then
-                ' Blank rows are prepared once, for grade 1's column count.
+                ' Blank rows are prepared once, for all 20 class columns.
                 For i = 1 To 60                     '学年ごとに、名前がない場合にも、データを書く。
                     NM(0, i) = i.ToString
-                    For ii = 1 To kmsu
+                    For ii = 1 To 20
                         NM(ii, i) = " "
                     Next
                 Next
@@ -1263,6 +1263,8 @@ Public Class Form3
     Private Sub Datagd()
         Dim enc As System.Text.Encoding = System.Text.Encoding.GetEncoding("SHIFT_JIS")
         flname = CurDir() + "\hkndata\namedata" + gnbg.ToString + ".csv"        'データを読み込む。
+        ' Names of the grade shown before do not stay past the end of a shorter file.
+        Array.Clear(NM, 0, NM.Length)
         Using sr As New TextFieldParser(flname, enc)                            'ファイルの指定学年のデータだけ読み込む。
             sr.TextFieldType = FieldType.Delimited
             sr.SetDelimiters(",")
@@ -1613,6 +1615,18 @@ Public Class Form3
                     End If
                 Next
             Next
+            ' The cut source cells are cleared before the paste is written, so cells where the
+            ' source and target overlap keep the pasted names.
+            For i = 1 To kmsu
+                For ii = 0 To 59
+                    If SCEL(ii, i) <> "" Then
+                        DataGridView1.Rows(ii).Cells(i).Style.BackColor = Color.White
+                        If hcp = 3 Then
+                            DataGridView1.Rows(ii).Cells(i).Value = ""
+                        End If
+                    End If
+                Next
+            Next
             For i = 0 To datCl.GetLength(0) - 1
                 For ii = 0 To datCl.GetLength(1) - 1
                     Dim ic = i + gyo
@@ -1628,18 +1642,6 @@ Public Class Form3
                     End If
                 Next
             Next
-            ' The cut source cells are cleared only after the paste is written, so cells where the
-            ' source and target overlap end up empty.
-            For i = 1 To kmsu
-                For ii = 0 To 59
-                    If SCEL(ii, i) <> "" Then
-                        DataGridView1.Rows(ii).Cells(i).Style.BackColor = Color.White
-                        If hcp = 3 Then
-                            DataGridView1.Rows(ii).Cells(i).Value = ""
-                        End If
-                    End If
-                Next
-            Next
             hcp = 0
             dosa = 0
             Tsmenu1.Enabled = True
@@ -1648,7 +1650,7 @@ Public Class Form3
             Tsmenu4.Enabled = False
         End If
         If dosa = 3 Then                            '切り取り。
-            If stsu = 0 Then Exit Sub
+            If stsu = 0 OrElse TextBox2.Text = "" Then Exit Sub
             ' hcp 3 makes the next paste clear the source cells.
             hcp = 3
             My.Computer.Clipboard.SetText(TextBox2.Text)

@@ -68,7 +68,8 @@ Public MustInherit Class FormTest
 
     ''' <summary>
     ''' Runs open, which shows modal forms one after another (a MessageBox is one too); each step
-    ''' drives the next of them, which is closed after it unless the step answered it.
+    ''' drives the next of them, which is closed after it unless the step answered it. A step may
+    ''' call Modal again for a dialog that its form opens: the newest form is driven first.
     ''' </summary>
     Protected Shared Sub Modal(ByVal open As Action, ByVal ParamArray steps() As Action(Of Form))
         Dim err As Exception = Nothing
@@ -76,7 +77,7 @@ Public MustInherit Class FormTest
         Dim tm As New Timer With {.Interval = 50}
         AddHandler tm.Tick, Sub()
                                 If done.Count = steps.Length Then Return
-                                Dim f = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(o) o.Visible AndAlso Not TypeOf o Is TheHoken.Form1 AndAlso Not done.Contains(o))
+                                Dim f = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(o) o.Visible AndAlso Not TypeOf o Is TheHoken.Form1 AndAlso Not done.Contains(o))
                                 If f Is Nothing Then Return
                                 done.Add(f)
                                 Try

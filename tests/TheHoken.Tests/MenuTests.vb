@@ -6,6 +6,9 @@ Public Class MenuTests
         SetUp()
         Dim f = Start()
         Klik(f.PictureBox1, f.Gakunen2, f.Kumi1, f.Nam1, f.Tuki7, f.Hi7, f.Jigen4, f.Skan22, f.Syoti11, f.Button1)
+        ' The same visit for 1年 A pupil 2; 2年's count file then ends after its one pupil.
+        Klik(f.Gakunen1, f.Kumi1, f.Nam2, f.Button1)
+        Write("ksudata2.csv", "No,1", "1,1")
         Dim hurt As String = Nothing
         Modal(Sub() f.Syukei.PerformClick(),
               Sub(x)
@@ -14,7 +17,7 @@ Public Class MenuTests
                   Klik(f2.Taisyo1)
                   hurt = Total(f2, "打撲")
               End Sub)
-        Assert.Equal("1", hurt)
+        Assert.Equal("2", hurt)
     End Sub
 
     <Fact>
@@ -42,6 +45,8 @@ Public Class MenuTests
     <Fact>
     Public Sub CorrectTypesANameIntoTheGridAfterADoubleClick()
         SetUp()
+        ' 2年's name file ends after its one pupil.
+        Write("namedata2.csv", "No,1", "1,石井")
         Dim f = Start()
         Klik(f.PictureBox1)
         Modal(Sub() f.Correct.PerformClick(),
@@ -54,9 +59,42 @@ Public Class MenuTests
                   Fire(g, "CellDoubleClick", New DataGridViewCellEventArgs(2, 1))
                   g.EditingControl.Text = "Mori"
                   g.EndEdit()
-                  Klik(f3.Button3)
+                  Klik(f3.Ghname2, f3.Button3)
               End Sub)
         Assert.Equal("2,田中,Mori", Lines("namedata1.csv")(2))
+        Dim n2 = Lines("namedata2.csv")
+        Assert.Equal(61, n2.Length)
+        Assert.Equal({"No,1", "1,石井", "2, "}, n2.Take(3))
+    End Sub
+
+    <Fact>
+    Public Sub CorrectCutsAndPastesNamesInTheGrid()
+        SetUp()
+        Dim f = Start()
+        Klik(f.PictureBox1)
+        Modal(Sub() f.Correct.PerformClick(),
+              Sub(x)
+                  Dim f3 = DirectCast(x, TheHoken.Form3)
+                  Klik(f3.Button1, f3.Button1)
+                  Dim g = f3.DataGridView1
+                  ' Selects cells of class A as a drag does, then presses Ctrl and k.
+                  Dim press = Sub(k As Keys, rows As Integer())
+                                  g.ClearSelection()
+                                  For Each r In rows
+                                      g.Rows(r).Cells(1).Selected = True
+                                  Next
+                                  Fire(g, "SelectionChanged")
+                                  Fire(g, "CellClick", New DataGridViewCellEventArgs(1, rows(0)))
+                                  Fire(f3.TextBox2, "KeyDown", New KeyEventArgs(Keys.Control Or k))
+                              End Sub
+                  ' Ctrl+X on an empty cell cuts nothing.
+                  press(Keys.X, {5})
+                  Assert.Equal(0, f3.hcp)
+                  ' 山田 and 田中 cut and pasted one row lower, over 田中's cell.
+                  press(Keys.X, {0, 1})
+                  press(Keys.V, {1})
+              End Sub)
+        Assert.Equal({"No,A,B", "1, ,川口", "2,山田,森", "3,田中, "}, Lines("namedata1.csv").Take(4))
     End Sub
 
     <Fact>

@@ -68,4 +68,27 @@ Public Class SetupTests
         Assert.Equal(gak, Lines("gakdata.csv"))
         Assert.False(File.Exists(Path.Combine(Dir, "hkndata", "ksudata1.csv")))
     End Sub
+
+    <Fact>
+    Public Sub BackFromTheNamesStepKeepsEachGradesClassesAndBlanksTheNames()
+        Dim f = Start()
+        Modal(Sub() Klik(f.PictureBox1), AddressOf Ok,
+              Sub(x)
+                  Dim f3 = DirectCast(x, TheHoken.Form3)
+                  Boxes(f3, "Gname", "1年", "2年")
+                  Klik(f3.Button1)
+                  Boxes(f3, "Cname", "A", "B")
+                  Klik(f3.Ghname2)
+                  Boxes(f3, "Cname", "1", "2", "3")
+                  Klik(f3.Button1, f3.Ghname2)
+                  f3.DataGridView1.Rows(0).Cells(3).Value = "生徒3"
+                  Klik(f3.Ghname1, f3.Ghname2)
+                  ' Back from 2年, answered Yes, then 2年 is shown again and the names step redone.
+                  Modal(Sub() Klik(f3.Button2), Sub(box) box.DialogResult = DialogResult.Yes)
+                  Assert.Equal("A", f3.Cname1.Text)
+                  Klik(f3.Ghname2, f3.Button1)
+              End Sub)
+        Assert.Equal("1,A,B" & String.Concat(Enumerable.Repeat(", ", 18)), Lines("cndata.csv")(0))
+        Assert.Equal("1, , , ", Lines("namedata2.csv")(1))
+    End Sub
 End Class

@@ -56,4 +56,21 @@ Public Class VisitTests
         Klik(f.ListBox1)
         Assert.False(f.Button2.Visible)
     End Sub
+
+    <Fact>
+    Public Sub AClassShowsOnlyItsOwnPupilsAndNoneIsChosenAfterAClassChange()
+        SetUp()
+        ' 1年 B has no names, and 2年's name file ends after its one pupil.
+        Write("namedata1.csv", {"No,A,B", "1,山田, ", "2,田中, "}.Concat(Enumerable.Range(3, 58).Select(Function(r) r & ", , ")).ToArray())
+        Write("namedata2.csv", "No,1", "1,石井")
+        Dim f = Start()
+        Klik(f.PictureBox1, f.Gakunen1, f.Kumi1, f.Nam2, f.Kumi2)
+        Assert.False(f.Nam1.Visible)
+        Assert.False(f.Nam2.Visible)
+        Klik(f.Tuki4, f.Hi10, f.Jigen2, f.Skan3, f.Syoti4, f.Button1)
+        Assert.Equal("名前 が未選択!!", f.Setlbl.Text)
+        Klik(f.Gakunen2, f.Kumi1)
+        Assert.True(f.Nam1.Visible)
+        Assert.False(f.Nam2.Visible)
+    End Sub
 End Class
