@@ -1,19 +1,24 @@
 Public Class SetupTests
     Inherits FormTest
 
+    ''' <summary>Form3's first two steps: 1年 with classes A and B, 2年 with 1, 2 and 3.</summary>
+    Private Shared Sub ToTheNames(ByVal f3 As TheHoken.Form3)
+        Boxes(f3, "Gname", "1年", "2年")
+        Klik(f3.Button1)
+        Boxes(f3, "Cname", "A", "B")
+        Klik(f3.Ghname2)
+        ' The grade on screen has more classes than 1年 and its names are only typed.
+        Boxes(f3, "Cname", "1", "2", "3")
+        Klik(f3.Button1)
+    End Sub
+
     <Fact>
     Public Sub SetupWritesTheFilesAndTheTitleThenShowsTheGrades()
         Dim f = Start()
         Modal(Sub() Klik(f.PictureBox1), AddressOf Ok,
               Sub(x)
                   Dim f3 = DirectCast(x, TheHoken.Form3)
-                  Boxes(f3, "Gname", "1年", "2年")
-                  Klik(f3.Button1)
-                  Boxes(f3, "Cname", "A", "B")
-                  Klik(f3.Ghname2)
-                  ' The grade on screen has more classes than 1年 and its names are only typed.
-                  Boxes(f3, "Cname", "1", "2", "3")
-                  Klik(f3.Button1)
+                  ToTheNames(f3)
                   Assert.False(f3.Mislbl.Visible, f3.Mislbl.Text)
                   Assert.Equal(2, f3.sagyo)
                   f3.DataGridView1.Rows(0).Cells(1).Value = "山田"
@@ -75,12 +80,8 @@ Public Class SetupTests
         Modal(Sub() Klik(f.PictureBox1), AddressOf Ok,
               Sub(x)
                   Dim f3 = DirectCast(x, TheHoken.Form3)
-                  Boxes(f3, "Gname", "1年", "2年")
-                  Klik(f3.Button1)
-                  Boxes(f3, "Cname", "A", "B")
+                  ToTheNames(f3)
                   Klik(f3.Ghname2)
-                  Boxes(f3, "Cname", "1", "2", "3")
-                  Klik(f3.Button1, f3.Ghname2)
                   f3.DataGridView1.Rows(0).Cells(3).Value = "生徒3"
                   Klik(f3.Ghname1, f3.Ghname2)
                   ' Back from 2年, answered Yes, then 2年 is shown again and the names step redone.
