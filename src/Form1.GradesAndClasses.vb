@@ -372,7 +372,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub Gakunen6_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Gakunen6.Click
+    Private Sub Gakunen6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Gakunen6.Click
         If gnbg <> 6 Then
             gnbg = 6 : Yomi()
         End If

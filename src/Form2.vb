@@ -1077,7 +1077,7 @@ Public Class Form2
             Csyukei()
         End If
     End Sub
-    Private Sub Cname16Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cname16.Click
+    Private Sub Cname16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cname16.Click
         kmbg = 16
         Kcolor()
         SP(0) = GNM(gnbg, 0) + " " + Cname16.Text + "組"
@@ -1313,7 +1313,7 @@ Public Class Form2
     ''' <summary>
     ''' Writes the shown grid to a Shift_JIS CSV: one header line, then one line per table row.
     ''' </summary>
-    Private Sub Button2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Dim SFD(55, 61) As String
         ' Month tables always have 13 rows. The per-pupil table keeps the stsu set by Csyukei.
         If kmk < 3 Then

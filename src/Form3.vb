@@ -255,7 +255,7 @@ Public Class Form3
     ''' keeps the current count; the others set it: 小 to 6, 中 to 3, 高 to 3, 中高 to 6 (中１ to 中３, then
     ''' 高１ to 高３).
     ''' </summary>
-    Private Sub ListBox4_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ListBox1.MouseDown    '学年を選択、設定。
+    Private Sub ListBox1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ListBox1.MouseDown    '学年を選択、設定。
         Dim wk As Integer = ListBox1.SelectedIndex                              '選択件数。
         If wk <> -1 Then
             Gname1.Visible = True
@@ -1491,10 +1491,10 @@ Public Class Form3
         DataGridView1.Focus()
         DataGridView1.BeginEdit(True)
     End Sub
-    Private Sub Form1_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.MouseEnter
+    Private Sub Form3_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.MouseEnter
         TextBox2.Focus()
     End Sub
-    Private Sub Form1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Click
+    Private Sub Form3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Click
         TextBox2.Focus()
     End Sub
     ''' <summary>
