@@ -184,24 +184,24 @@ Partial Public Class Form1
             Try
 
                 Dim str As String = "s"
-                ' The name is "s", gnbg unpadded, then subject and student each padded to two
+                ' The name is "s", gnbg unpadded, then class and pupil each padded to two
                 ' digits: gnbg=2, kmbg=3, stbg=31 gives "s20331". Values of 100 or more widen
                 ' their part of the name.
                 str = str & gnbg.ToString
 
-                str = str & kmbg.ToString.PadLeft(2, CChar("0")) '科目
-                str = str & stbg.ToString.PadLeft(2, CChar("0")) '生徒
+                str = str & kmbg.ToString.PadLeft(2, "0"c) 'クラス
+                str = str & stbg.ToString.PadLeft(2, "0"c) '生徒
 
                 ' CurDir is the process's current directory, which can differ from the
                 ' executable's folder.
-                Dim Ktp As String = CurDir() & "\hkndata\kjndata\" & str & ".csv"
+                Dim path As String = CurDir() & "\hkndata\kjndata\" & str & ".csv"
 
                 Dim i As Integer = 0
 
                 Dim textFields As String
                 ' An encoding name that Encoding.GetEncoding does not know throws here, inside the
                 ' Try.
-                Using parser As New Microsoft.VisualBasic.FileIO.TextFieldParser(Ktp, System.Text.Encoding.GetEncoding(mcode))
+                Using parser As New Microsoft.VisualBasic.FileIO.TextFieldParser(path, System.Text.Encoding.GetEncoding(mcode))
                     parser.TextFieldType = FileIO.FieldType.Delimited
                     parser.SetDelimiters(",")
                     ' Quotes stay part of the field text, so a quoted field fails the digit parse
@@ -224,28 +224,25 @@ Partial Public Class Form1
                 ' KDT(1) to KDT(ksu) are read.
                 For n = 1 To ksu
 
-                    Dim YB As Integer '括弧内の年を表す変数
-                    Dim TS As Integer '括弧内の月を表す変数
-                    Dim kk As Integer '括弧内の科目数を表す変数
-                    Dim bi As Integer '括弧内の時間目数を表す変数
+                    Dim tk As Integer '月
+                    Dim hi As Integer '日
+                    Dim ji As Integer '時限
+                    Dim sk As Integer '疾病
+                    Dim sy As Integer '処置
 
-                    Dim SA As Integer '括弧内の算定区分を表す変数
-
-                    ' Each field is a fixed-width digit string read by 1-based position: 1-2 year,
-                    ' 3-4 month, 5-6 subject, 7-8 period, 9-10 billing category. A field shorter
+                    ' Each field is a fixed-width digit string read by 1-based position: 1-2 month,
+                    ' 3-4 day, 5-6 period, 7-8 illness, 9-10 treatment. A field shorter
                     ' than 10 characters or holding non-digits throws and ends in the Catch.
-                    YB = Integer.Parse(Strings.Left(KDT(n), 2)) '年
-                    TS = Integer.Parse(Mid(KDT(n), 3, 2)) '月
-                    kk = Integer.Parse(Mid(KDT(n), 5, 2)) '指導科目
-                    bi = Integer.Parse(Mid(KDT(n), 7, 2)) '時間目
-                    SA = Integer.Parse(Mid(KDT(n), 9, 2)) '算定区分
+                    tk = Integer.Parse(Strings.Left(KDT(n), 2)) '月
+                    hi = Integer.Parse(Mid(KDT(n), 3, 2)) '日
+                    ji = Integer.Parse(Mid(KDT(n), 5, 2)) '時限
+                    sk = Integer.Parse(Mid(KDT(n), 7, 2)) '疾病
+                    sy = Integer.Parse(Mid(KDT(n), 9, 2)) '処置
 
-                    ' For the field "2504030712" this gives YB=25, TS=4, kk=3, bi=7, SA=12, shown
-                    ' as "25/4[" & TM(3) & "] " & SP(7) & " (" & SC(12) & ")". TM, SP and SC need
+                    ' For the field "0415030712" this gives tk=4, hi=15, ji=3, sk=7, sy=12, shown
+                    ' as "4/15[" & TM(3) & "] " & SP(7) & " (" & SC(12) & ")". TM, SP and SC need
                     ' an entry at every code a file can hold.
-                    Dim TXT As String = YB.ToString & "/" & TS.ToString & "[" & TM(kk) & "] " & SP(bi) & " (" & SC(SA) & ")"
-
-                    ListBox1.Items.Add(TXT)
+                    ListBox1.Items.Add(tk.ToString & "/" & hi.ToString & "[" & TM(ji) & "] " & SP(sk) & " (" & SC(sy) & ")")
                 Next
 
             Catch ex As Exception
