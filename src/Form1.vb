@@ -3,43 +3,32 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     '-----------------------------変数定義-------------------------------
-    '集計回数
+    'クラスの最後の出席番号
     Public stsu As Integer
-    '科目数
-    'ファイル内科目名
-    'ファイル内得点
-    'ファイル内データ日時
-    'ファイル内集計レコードバッファ
-    '学年-クラス-生徒名
-    'ファイル内学年
-    'ファイル内クラス
-    '科目名-得点-集計レコードパック
-    'ファイル内の学年・クラス・生徒名を格納する配列数
+    '学年数
     Public gnsu As Integer
-    '学年-クラス-生徒名-第２配列値
+    '選択した学年
     Public gnbg As Integer
-    '科目数-第２配列値
+    '選択したクラス
     Public kmbg As Integer
-    '集計回数-第２配列値
+    '選択した生徒の出席番号
     Public stbg As Integer
-    '科目名-点数-前後点数-クラス順位-クラス数-クラス点数-全体順位-全体人数-全体点数-日付
-    '-クラス平均点-学年順位-学年人数-学年平均点-第２配列値
+    '選択した月
     Public tkbg As Integer
-    'ファイル内データ日時-第２配列値
+    '選択した日
     Public hibg As Integer
-    'ファイル内集計レコードバッファ-第２配列値
+    '選択した時限
     Public jibg As Integer
-    '学年-第２配列値
+    '選択した疾病
     Public skbg As Integer
-    'クラス-第２配列値
+    '選択した処置
     Public sybg As Integer
-    '日付数値index
+    '削除する来室データの行
     Public idx As Integer
     Public clp As Integer
     Public smp As Integer
-    '選択％値による科目抽出の場合の対象教科
 
-    '--------------------------------グラフ用変数--------------------------
+    '--------------------------------名前・月・日のラベル--------------------------
     Private stname() As Label
     ''' <summary>
     ''' Like stname, these arrays are declared without a size, so each stays Nothing until an array

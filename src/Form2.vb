@@ -13,7 +13,7 @@ Public Class Form2
     ''' <summary>
     ''' CNM(slot, grade). Slots 1 to 20 are the class button captions.
     ''' </summary>
-    Public CNM(21, 7) As String 'クラス（学年）毎の組数格納用
+    Public CNM(21, 7) As String '学年毎のクラス名格納用
     ''' <summary>
     ''' KS(class, pupil number) from ksudata. A positive value means the pupil's record file is
     ''' read.
@@ -31,14 +31,10 @@ Public Class Form2
     Public SDT(55, 61) As Integer '集計結果格納用
     Public SP(30) As String '疾病名格納用
     Public SC(15) As String '処置名格納用
-    Public TM(12) As String '関連施設格納用
+    Public TM(12) As String '時限名格納用
     Public MN(13) As String '月名格納用
     Public gnsu As Integer '保健室データにある学年数
-    ''' <summary>
-    ''' The code sets this from GNM(gnbg, 1) and uses it to decide how many class buttons appear, so
-    ''' it holds the number of classes in the chosen grade.
-    ''' </summary>
-    Public kmsu As Integer '集計するクラスの生徒数
+    Public kmsu As Integer '集計する学年のクラス数
     Public gnbg As Integer '集計する学年の識別子
     Public kmbg As Integer '集計するクラスの識別子
     ''' <summary>

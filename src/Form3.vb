@@ -37,7 +37,7 @@ Public Class Form3
     Public kmsu As Integer                          'クラス数。
     Public sagyo As Integer                         '作業。
     Public gnbg As Integer                          '学年の番号を保持、訂正するために。
-    Public tes As Integer                           'テストデータ読み込みの判断。
+    Public tes As Integer                           '訂正の判断、1で保存したデータを訂正する。
     Public gyo As Integer                           '行。
     Public retu As Integer                          '列。
     Public stsu As Integer                          '選択数。
@@ -72,9 +72,9 @@ Public Class Form3
             NMSV(i) = 0                             '1で学年の名前があることにする。
         Next
         tes = 0
-        ' When Form1.clp is 3 the form runs in test mode (tes = 1) and fills its arrays from
+        ' When Form1.clp is 3 the form runs in correction mode (tes = 1) and fills its arrays from
         ' gakdata.csv and cndata.csv.
-        If Form1.clp = 3 Then                       'テストデータの読み込み。
+        If Form1.clp = 3 Then                       '訂正するデータの読み込み。
             tes = 1
             Dim Fields As String()
             flname = CurDir() + "\hkndata\gakdata.csv"    'セットするデータ、学年名クラス数。
@@ -225,7 +225,7 @@ Public Class Form3
             If mis > 0 Then
                 If MessageBox.Show(GNM(mis, 0) & "が未入力ですが、終了しますか？", "終了", _
                     MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.No Then Exit Sub
-                ' Outside test mode, confirming overwrites gakdata.csv with two lines of six
+                ' Outside correction mode, confirming overwrites gakdata.csv with two lines of six
                 ' zeros, replacing the saved grade names and counts.
                 If tes = 0 Then
                     Dim enc As System.Text.Encoding = System.Text.Encoding.GetEncoding("SHIFT_JIS")
@@ -344,7 +344,7 @@ Public Class Form3
             gnbg = 1
         End If
         ' Going back from the names step and then forward again rewrites every namedata file
-        ' blank, hence the warning, whose default button is No. In test mode the files are not
+        ' blank, hence the warning, whose default button is No. In correction mode the files are not
         ' rewritten, so the current grade is saved instead.
         If sagyo = 2 Then                           '名前の入力・変更中。
             If tes = 0 Then
@@ -371,7 +371,7 @@ Public Class Form3
         Dim mis, mojsu As Integer
         mis = 0                                     '間違いの場所を示す。
         If sagyo = 0 Then                           '学年名を設定中。
-            ' In test mode the grade count read at load is kept, since the spinner is hidden.
+            ' In correction mode the grade count read at load is kept, since the spinner is hidden.
             If tes = 0 Then                         '学年数の再設定の場合、しない。
                 Dim wks As Object = Cngnsu.Value
                 gnsu = Integer.Parse(wks.ToString)
@@ -807,7 +807,7 @@ Public Class Form3
             PictureBox1.Visible = False
             Dim enc As System.Text.Encoding = System.Text.Encoding.GetEncoding("SHIFT_JIS")
             NM(0, 0) = "No"
-            ' Outside test mode every namedata file is rewritten here with its class header and 60
+            ' Outside correction mode every namedata file is rewritten here with its class header and 60
             ' blank rows, which erases names saved earlier. Button2_Click warns about this.
             If tes = 0 Then
                 ' Blank rows are prepared once, for all 20 class columns.
@@ -1220,7 +1220,7 @@ Public Class Form3
                     ListBox2.Height = 62
                 End If
                 kmsu = Integer.Parse(GNM(gnbg, 1))
-                ' In test mode the spinner is hidden and counts cannot change.
+                ' In correction mode the spinner is hidden and counts cannot change.
                 If tes = 0 Then
                     Cngnsu.Value = kmsu
                 End If
@@ -1704,8 +1704,8 @@ Public Class Form3
         If mis > 0 Then
             If MessageBox.Show(GNM(mis, 0) & "が未入力ですが、終了しますか？", "終了", _
                 MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.No Then Exit Sub
-            ' Outside test mode, confirming overwrites gakdata.csv with zeros, as in Endd_Click.
-            If tes = 0 Then                     'テストでは書かない。
+            ' Outside correction mode, confirming overwrites gakdata.csv with zeros, as in Endd_Click.
+            If tes = 0 Then                     '訂正では書かない。
                 Dim enc As System.Text.Encoding = System.Text.Encoding.GetEncoding("SHIFT_JIS")
                 Dim fpass As String
                 fpass = CurDir() + "\hkndata\gakdata.csv"
@@ -1736,7 +1736,7 @@ Public Class Form3
     End Sub
     ''' <summary>
     ''' Runs on every close, including after Endd_Click and Button3_Click. From step 2 it saves the
-    ''' grid again and, outside test mode, writes the zero gakdata.csv without asking when any grade
+    ''' grid again and, outside correction mode, writes the zero gakdata.csv without asking when any grade
     ''' is incomplete.
     ''' </summary>
     Private Sub Form3_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed         '作業終了×の場合。
