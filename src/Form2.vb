@@ -132,7 +132,6 @@ Public Class Form2
             parser1.TextFieldType = FileIO.FieldType.Delimited
             parser1.SetDelimiters(",")
             parser1.HasFieldsEnclosedInQuotes = False 'TextFileの設定も変える必要がある
-            ' 4.データを読み込む
             Dim read As String() ' 読み込み値を格納する変数
             Dim rdata As String   ' 読み込み値を格納する変数
             Do Until parser1.EndOfData
@@ -154,7 +153,6 @@ Public Class Form2
             parser2.TextFieldType = FileIO.FieldType.Delimited
             parser2.SetDelimiters(",")
             parser2.HasFieldsEnclosedInQuotes = False 'TextFileの設定も変える必要がある
-            ' 4.データを読み込む
             Dim read2 As String() ' 読み込み値を格納する変数
             Dim rdata2 As String   ' 読み込み値を格納する変数
             i = 0 'CNM( i , j )の行
@@ -660,7 +658,6 @@ Public Class Form2
                 parser2.TextFieldType = FileIO.FieldType.Delimited
                 parser2.SetDelimiters(",")
                 parser2.HasFieldsEnclosedInQuotes = False 'TextFileの設定も変える必要がある
-                ' 4.データを読み込む
                 Dim read2 As String() ' 読み込み値を格納する変数
                 Dim rdata2 As String   ' 読み込み値を格納する変数
                 Dim i2 As Integer = 0 'NM( i2 , j2 )の行
@@ -742,13 +739,11 @@ Public Class Form2
                             ' class 3, pupil 15 gives 20315 and the file s20315.csv. A missing
                             ' file raises an exception that nothing here catches.
                             Dim cd As Integer = a * 10000 + 100 * b + c
-                            Dim scd As String = cd.ToString
-                            Dim flnc As String = CurDir() + "\hkndata\kjndata\s" + scd + ".csv"
+                            Dim flnc As String = CurDir() + "\hkndata\kjndata\s" + cd.ToString + ".csv"
                             Using parser1 As New FileIO.TextFieldParser(flnc, System.Text.Encoding.GetEncoding("SHIFT_JIS"))
                                 parser1.TextFieldType = FileIO.FieldType.Delimited
                                 parser1.SetDelimiters(",")
                                 parser1.HasFieldsEnclosedInQuotes = False
-                                i2 = 0
                                 Dim read As String()
                                 Dim rdata As String
                                 Do Until parser1.EndOfData
@@ -756,7 +751,6 @@ Public Class Form2
                                     For Each rdata In read
                                         c1 = c1 + 1
                                         ALLDT(c1) = rdata
-                                        i2 = i2 + 1
                                     Next
                                 Loop
                             End Using
@@ -773,7 +767,6 @@ Public Class Form2
                 parser2.TextFieldType = FileIO.FieldType.Delimited
                 parser2.SetDelimiters(",")
                 parser2.HasFieldsEnclosedInQuotes = False 'TextFileの設定も変える必要がある
-                ' 4.データを読み込む
                 Dim read2 As String() ' 読み込み値を格納する変数
                 Dim rdata2 As String   ' 読み込み値を格納する変数
                 Dim i2 As Integer = 0 'KS( i2 , j2 )の行
@@ -793,13 +786,11 @@ Public Class Form2
                     If KS(b, c) = "" Then KS(b, c) = "0"
                     If Integer.Parse(KS(b, c)) > 0 Then
                         Dim cd As Integer = gnbg * 10000 + 100 * b + c
-                        Dim scd As String = cd.ToString
-                        Dim flnc As String = CurDir() + "\hkndata\kjndata\s" + scd + ".csv"
+                        Dim flnc As String = CurDir() + "\hkndata\kjndata\s" + cd.ToString + ".csv"
                         Using parser1 As New FileIO.TextFieldParser(flnc, System.Text.Encoding.GetEncoding("SHIFT_JIS"))
                             parser1.TextFieldType = FileIO.FieldType.Delimited
                             parser1.SetDelimiters(",")
                             parser1.HasFieldsEnclosedInQuotes = False 'TextFileの設定も変える必要がある
-                            Dim i2 As Integer = 0
                             Dim read As String() ' 読み込み値を格納する変数
                             Dim rdata As String   ' 読み込み値を格納する変数
                             Do Until parser1.EndOfData
@@ -807,7 +798,6 @@ Public Class Form2
                                 For Each rdata In read
                                     c1 = c1 + 1
                                     ALLDT(c1) = rdata
-                                    i2 = i2 + 1
                                 Next
                             Loop
                         End Using
@@ -823,7 +813,6 @@ Public Class Form2
                 parser2.TextFieldType = FileIO.FieldType.Delimited
                 parser2.SetDelimiters(",")
                 parser2.HasFieldsEnclosedInQuotes = False 'TextFileの設定も変える必要がある
-                ' 4.データを読み込む
                 Dim read2 As String() ' 読み込み値を格納する変数
                 Dim rdata2 As String   ' 読み込み値を格納する変数
                 Dim i2 As Integer = 0 'KS( i2 , j2 )の行
@@ -842,13 +831,11 @@ Public Class Form2
                 If KS(kmbg, c) = "" Then KS(kmbg, c) = "0"
                 If Integer.Parse(KS(kmbg, c)) > 0 Then
                     Dim cd As Integer = gnbg * 10000 + 100 * kmbg + c
-                    Dim scd As String = cd.ToString
-                    Dim flnc As String = CurDir() + "\hkndata\kjndata\s" + scd + ".csv"
+                    Dim flnc As String = CurDir() + "\hkndata\kjndata\s" + cd.ToString + ".csv"
                     Using parser1 As New FileIO.TextFieldParser(flnc, System.Text.Encoding.GetEncoding("SHIFT_JIS"))
                         parser1.TextFieldType = FileIO.FieldType.Delimited
                         parser1.SetDelimiters(",")
                         parser1.HasFieldsEnclosedInQuotes = False 'TextFileの設定も変える必要がある
-                        Dim i2 As Integer = 0
                         Dim read As String() ' 読み込み値を格納する変数
                         Dim rdata As String   ' 読み込み値を格納する変数
                         Do Until parser1.EndOfData
@@ -856,7 +843,6 @@ Public Class Form2
                             For Each rdata In read
                                 c1 = c1 + 1
                                 ALLDT(c1) = rdata
-                                i2 = i2 + 1
                             Next
                         Loop
                     End Using
@@ -1149,7 +1135,6 @@ Public Class Form2
             parser2.TextFieldType = FileIO.FieldType.Delimited
             parser2.SetDelimiters(",")
             parser2.HasFieldsEnclosedInQuotes = False 'TextFileの設定も変える必要がある
-            ' 4.データを読み込む
             Dim read2 As String() ' 読み込み値を格納する変数
             Dim rdata2 As String   ' 読み込み値を格納する変数
             Dim i2 As Integer = 0 'KS( i2 , j2 )の行
@@ -1180,28 +1165,22 @@ Public Class Form2
             If KS(kmbg, b) = "" Then KS(kmbg, b) = "0"
             If Integer.Parse(KS(kmbg, b)) > 0 Then
                 Dim cd As Integer = gnbg * 10000 + 100 * kmbg + b
-                Dim scd As String = cd.ToString
-                Dim flnc As String = CurDir() + "\hkndata\kjndata\s" + scd + ".csv"
+                Dim flnc As String = CurDir() + "\hkndata\kjndata\s" + cd.ToString + ".csv"
                 Using parser1 As New FileIO.TextFieldParser(flnc, System.Text.Encoding.GetEncoding("SHIFT_JIS"))
                     parser1.TextFieldType = FileIO.FieldType.Delimited
                     parser1.SetDelimiters(",")
                     parser1.HasFieldsEnclosedInQuotes = False 'TextFileの設定も変える必要がある
-                    ' 4.データを読み込む
-                    Dim i2 As Integer = 0
                     Dim read As String() ' 読み込み値を格納する変数
                     Dim rdata As String   ' 読み込み値を格納する変数
                     Do Until parser1.EndOfData
                         read = parser1.ReadFields()
                         For Each rdata In read
                             c1 = c1 + 1
-                            Dim bg As Integer = 100 + b
-                            Dim sbg As String = bg.ToString
                             ALLDT(c1) = rdata
                             ' The pupil number is appended as two digits so each record can still
                             ' be traced to its pupil after all files are merged. For example, b =
-                            ' 7 gives 107, so "07" is added to the record.
-                            ALLDT(c1) += Strings.Right(sbg, 2)
-                            i2 = i2 + 1
+                            ' 7 adds "07" to the record.
+                            ALLDT(c1) += b.ToString("00")
                         Next
                     Loop
                 End Using
