@@ -314,8 +314,7 @@ Public Class Form3
                 Gname6.Text = "高３"
                 Cngnsu.Value = 6
             End If
-            Dim wks As Object = Cngnsu.Value
-            gnsu = Integer.Parse(wks.ToString)
+            gnsu = Integer.Parse(Cngnsu.Value.ToString)
             If gnsu >= 2 Then
                 gbg2.Visible = True
                 Gname2.Visible = True
@@ -373,8 +372,7 @@ Public Class Form3
         If sagyo = 0 Then                           '学年名を設定中。
             ' In correction mode the grade count read at load is kept, since the spinner is hidden.
             If tes = 0 Then                         '学年数の再設定の場合、しない。
-                Dim wks As Object = Cngnsu.Value
-                gnsu = Integer.Parse(wks.ToString)
+                gnsu = Integer.Parse(Cngnsu.Value.ToString)
             End If
             GNM(1, 0) = Gname1.Text                 '学年名をセットする。
             GNM(2, 0) = Gname2.Text
@@ -858,14 +856,13 @@ Public Class Form3
     ''' it is the grade count.
     ''' </summary>
     Private Sub Cngnsu_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Cngnsu.MouseDown            'クラス数の指定。
-        Dim wks As Object = Cngnsu.Value
         If sagyo = 1 Then     'クラス名。
             GNM(gnbg, 1) = Cngnsu.Value.ToString
-            kmsu = Integer.Parse(wks.ToString)
+            kmsu = Integer.Parse(Cngnsu.Value.ToString)
             Kum()
             Exit Sub
         Else                  '学年名。
-            gnsu = Integer.Parse(wks.ToString)      '数字を設定する。
+            gnsu = Integer.Parse(Cngnsu.Value.ToString)      '数字を設定する。
             ' The control allows 20 because it also counts classes; grades stop at six.
             If gnsu > 6 Then
                 Cngnsu.Value = 6
@@ -1600,7 +1597,7 @@ Public Class Form3
         If dosa = 2 Then                                '貼り付け。
             Dim clp As String = Clipboard.GetText
             If clp = "" Then Exit Sub
-            ' Framework 4.5 has no String.Split overload taking one string, so vbCrLf is converted
+            ' .NET Framework has no String.Split overload taking one string, so vbCrLf is converted
             ' to its first character and lines are split on CR only. The LF left at the start of
             ' each following line is removed below, and the empty piece after a trailing line
             ' break is skipped.
